@@ -82,7 +82,7 @@ Public Class Form1
     End Sub
 
     Private Sub MenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem15.Click
-
+        Help.ShowHelp(Me, CNetHelpProvider.HelpNamespace, CNetHelpProvider.GetHelpNavigator(Me), CNetHelpProvider.GetHelpKeyword(Me))
     End Sub
 
     Private Sub MenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem17.Click

@@ -4,6 +4,11 @@
 ''' </summary>
 Public Class Form2
 
+    ' The saved customers: one table of four columns, kept as XML in clientes.xml beside the program.
+    Private Datos As New DataSet("Clientes")
+    Private Clientes As DataTable = Datos.Tables.Add("Cliente")
+    Private Archivo As String = IO.Path.Combine(Application.StartupPath, "clientes.xml")
+
     ''' <summary>
     ''' InitializeComponent must run first, because every control field stays Nothing until it has
     ''' been called.
@@ -34,12 +39,20 @@ Public Class Form2
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Mostrar(HScrollBar1.Value) 'Vuelve al cliente de la barra
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If TextBox1.Text = "" OrElse Not Clientes.Rows.Find(TextBox1.Text) Is Nothing Then
+            MsgBox("El Código está vacío o ya existe", MsgBoxStyle.Exclamation, "Mantenimiento de Datos de Clientes")
+            Exit Sub
+        End If
+        Clientes.Rows.Add(TextBox1.Text, TextBox2.Text, TextBox3.Text, TextBox4.Text)
+        Guardar(Clientes.Rows.Count - 1)
     End Sub
 
     Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar1.Scroll
+        Mostrar(e.NewValue)
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
@@ -55,12 +68,65 @@ Public Class Form2
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim Cliente As DataRow = Buscar()
+        If Cliente Is Nothing Then Exit Sub
+        Cliente.ItemArray = New Object() {TextBox1.Text, TextBox2.Text, TextBox3.Text, TextBox4.Text}
+        Guardar(Clientes.Rows.IndexOf(Cliente))
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim Cliente As DataRow = Buscar()
+        If Cliente Is Nothing Then Exit Sub
+        Clientes.Rows.Remove(Cliente)
+        Guardar(HScrollBar1.Value)
     End Sub
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Clientes.Columns.Add("Codigo")
+        Clientes.Columns.Add("Nombre")
+        Clientes.Columns.Add("Direccion")
+        Clientes.Columns.Add("Telefono")
+        Clientes.PrimaryKey = New DataColumn() {Clientes.Columns(0)}
+        If IO.File.Exists(Archivo) Then Datos.ReadXml(Archivo)
+        HScrollBar1.LargeChange = 1 'Un cliente por paso
+        Mostrar(0)
+    End Sub
+
+    ''' <summary>
+    ''' The saved customer whose code is in the code field; when there is none, a MsgBox says so and
+    ''' Nothing is returned.
+    ''' </summary>
+    Private Function Buscar() As DataRow
+        Buscar = Clientes.Rows.Find(TextBox1.Text)
+        If Buscar Is Nothing Then
+            MsgBox("No existe un Cliente con ese Código", MsgBoxStyle.Exclamation, "Mantenimiento de Datos de Clientes")
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Writes every customer to the data file, then shows the one at Posicion.
+    ''' </summary>
+    Private Sub Guardar(ByVal Posicion As Integer)
+        Datos.WriteXml(Archivo)
+        Mostrar(Posicion)
+    End Sub
+
+    ''' <summary>
+    ''' Fits the scroll bar to the number of customers and shows the one at Posicion (the last one
+    ''' when Posicion is past the end) in the four fields; with no customer the fields are cleared.
+    ''' </summary>
+    Private Sub Mostrar(ByVal Posicion As Integer)
+        HScrollBar1.Maximum = Math.Max(Clientes.Rows.Count - 1, 0)
+        HScrollBar1.Value = Math.Min(Posicion, HScrollBar1.Maximum)
+        If Clientes.Rows.Count = 0 Then
+            Button1_Click(Nothing, Nothing)
+            Exit Sub
+        End If
+        Dim Cliente As DataRow = Clientes.Rows(HScrollBar1.Value)
+        TextBox1.Text = Cliente(0).ToString()
+        TextBox2.Text = Cliente(1).ToString()
+        TextBox3.Text = Cliente(2).ToString()
+        TextBox4.Text = Cliente(3).ToString()
     End Sub
 
     ''' <summary>

@@ -1,0 +1,85 @@
+Public Class ClientesTests
+
+    Private ReadOnly Archivo As String = IO.Path.Combine(Application.StartupPath, "clientes.xml")
+
+    ''' <summary>
+    ''' Opens Form2 as Aplicación > "Sistema de Consulta de Datos" does.
+    ''' </summary>
+    Private Function Abrir(ByVal Principal As Form1) As Form2
+        Principal.MenuItem26.PerformClick()
+        Return Abierta(Of Form2)()
+    End Function
+
+    Private Sub Escribir(ByVal Datos As Form2, ByVal ParamArray Campos As String())
+        Datos.TextBox1.Text = Campos(0)
+        Datos.TextBox2.Text = Campos(1)
+        Datos.TextBox3.Text = Campos(2)
+        Datos.TextBox4.Text = Campos(3)
+    End Sub
+
+    Private Function Campos(ByVal Datos As Form2) As String
+        Return String.Join("|", Datos.TextBox1.Text, Datos.TextBox2.Text, Datos.TextBox3.Text, Datos.TextBox4.Text)
+    End Function
+
+    Private Sub Desplazar(ByVal Datos As Form2, ByVal Posicion As Integer)
+        Lanzar(Datos.HScrollBar1, "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, Posicion))
+    End Sub
+
+    <Fact>
+    Public Sub GrabaRecorreActualizaYElimina()
+        Try
+            Using Principal As New Form1
+                Principal.Show()
+                Dim Datos As Form2 = Abrir(Principal)
+                Escribir(Datos, "1", "Ana Pérez", "Calle Mayor 1", "910000001")
+                Datos.Button2.PerformClick()
+                Escribir(Datos, "2", "Luis Gómez", "Gran Vía 2", "910000002")
+                Datos.Button2.PerformClick()
+                Assert.Equal(1, Datos.HScrollBar1.Maximum)
+                Desplazar(Datos, 0)
+                Assert.Equal("1|Ana Pérez|Calle Mayor 1|910000001", Campos(Datos))
+                Desplazar(Datos, 1)
+                Assert.Equal("2|Luis Gómez|Gran Vía 2|910000002", Campos(Datos))
+                Desplazar(Datos, 0)
+                Datos.TextBox3.Text = "Calle Menor 3"
+                Datos.Button3.PerformClick()
+                Datos.TextBox2.Text = "Sin grabar"
+                Datos.Button5.PerformClick()
+                Assert.Equal("1|Ana Pérez|Calle Menor 3|910000001", Campos(Datos))
+                Desplazar(Datos, 1)
+                Datos.Button4.PerformClick()
+                Datos.Button6.PerformClick()
+                Dim Otra As Form2 = Abrir(Principal)
+                Assert.Equal(0, Otra.HScrollBar1.Maximum)
+                Assert.Equal("1|Ana Pérez|Calle Menor 3|910000001", Campos(Otra))
+            End Using
+        Finally
+            IO.File.Delete(Archivo)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RechazaCodigoVacioRepetidoOInexistente()
+        Try
+            Using Principal As New Form1
+                Principal.Show()
+                Dim Datos As Form2 = Abrir(Principal)
+                Escribir(Datos, "1", "Ana Pérez", "", "")
+                Datos.Button2.PerformClick()
+                Escribir(Datos, "", "Sin código", "", "")
+                Assert.Equal(1, Responder(DialogResult.OK, AddressOf Datos.Button2.PerformClick))
+                Escribir(Datos, "1", "Repetido", "", "")
+                Assert.Equal(1, Responder(DialogResult.OK, AddressOf Datos.Button2.PerformClick))
+                Escribir(Datos, "9", "Nadie", "", "")
+                Assert.Equal(1, Responder(DialogResult.OK, AddressOf Datos.Button3.PerformClick))
+                Assert.Equal(1, Responder(DialogResult.OK, AddressOf Datos.Button4.PerformClick))
+                Datos.Button6.PerformClick()
+                Dim Otra As Form2 = Abrir(Principal)
+                Assert.Equal(0, Otra.HScrollBar1.Maximum)
+                Assert.Equal("1|Ana Pérez||", Campos(Otra))
+            End Using
+        Finally
+            IO.File.Delete(Archivo)
+        End Try
+    End Sub
+End Class
