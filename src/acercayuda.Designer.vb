@@ -42,7 +42,7 @@ Partial Class acercayuda
         Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(24, 64)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(456, 176)
+        Me.Label2.Size = New System.Drawing.Size(456, 96)
         Me.Label2.TabIndex = 1
         Me.Label2.Text = "Esta Aplicación fue diseñada cumpliendo las carácteristicas exijida por la Asignatura " & _
         "INTERACCION PERSONA ORDENADOR: Prof. Luis Ortega Sanz, Univ. de Oviedo-España." & vbCrLf & vbCrLf & _
@@ -55,7 +55,7 @@ Partial Class acercayuda
         Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button1.ForeColor = System.Drawing.Color.Blue
-        Me.Button1.Location = New System.Drawing.Point(208, 256)
+        Me.Button1.Location = New System.Drawing.Point(208, 176)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(88, 32)
         Me.Button1.TabIndex = 2
@@ -65,7 +65,7 @@ Partial Class acercayuda
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(192, Byte))
-        Me.ClientSize = New System.Drawing.Size(504, 304)
+        Me.ClientSize = New System.Drawing.Size(504, 224)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
