@@ -25,11 +25,10 @@ Public Class VentanasTests
             Principal.Show()
             Principal.MenuItem26.PerformClick()
             Dim Datos As Form2 = Abierta(Of Form2)()
-            Dim Orden As Control() = {Datos.TextBox1, Datos.TextBox2, Datos.TextBox3, Datos.TextBox4, Datos.Button2}
-            Orden(0).Focus()
-            For i As Integer = 0 To 3
-                Assert.True(Esperar(Function() Datos.ActiveControl Is Orden(i)))
-                Lanzar(Orden(i), "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+            Datos.TextBox1.Focus()
+            For Each Campo As Control In {Datos.TextBox1, Datos.TextBox2, Datos.TextBox3, Datos.TextBox4}
+                Assert.True(Esperar(Function() Datos.ActiveControl Is Campo))
+                Lanzar(Campo, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
             Next
             Assert.True(Esperar(Function() Datos.ActiveControl Is Datos.Button2))
             For Each Campo As TextBox In {Datos.TextBox1, Datos.TextBox2, Datos.TextBox3, Datos.TextBox4}
