@@ -41,7 +41,7 @@ Public Class Form1Tests
     Public Sub ArchivoMsWordArrancaWord()
         Using Principal As New Form1
             Principal.Show()
-            Principal.MenuItem23.PerformClick()
+            Assert.Null(Record.Exception(AddressOf Principal.MenuItem23.PerformClick))
         End Using
     End Sub
 End Class
