@@ -130,32 +130,33 @@ Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Character code 13 is the carriage return that Enter sends. e.Handled is left False, so the
-    ''' key still gets the text box's default processing after focus moves.
+    ''' Keys.Enter has the value 13, the character code of the carriage return that Enter sends.
+    ''' e.Handled is left False, so the key still gets the text box's default processing after focus
+    ''' moves.
     ''' </summary>
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
 
         'Para que al precionar la tecla enter o intro la cursor se valla
         'al campo deceado
-        If (Asc(e.KeyChar) = 13) Then
+        If (Asc(e.KeyChar) = Keys.Enter) Then
             TextBox2.Focus() 'Siguiente campo "TEXTBOX2"
         End If
     End Sub
 
     Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
-        If (Asc(e.KeyChar) = 13) Then
+        If (Asc(e.KeyChar) = Keys.Enter) Then
             TextBox3.Focus() 'Siguiente campo "TEXTBOX3"
         End If
     End Sub
 
     Private Sub TextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox3.KeyPress
-        If (Asc(e.KeyChar) = 13) Then
+        If (Asc(e.KeyChar) = Keys.Enter) Then
             TextBox4.Focus() 'Siguiente campo "TEXTBOX4"
         End If
     End Sub
 
     Private Sub TextBox4_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox4.KeyPress
-        If (Asc(e.KeyChar) = 13) Then
+        If (Asc(e.KeyChar) = Keys.Enter) Then
             ' The last field hands focus to the Save button instead of wrapping back to the code
             ' field.
             Button2.Focus()     'Siguiente campo "BUTTON2" Botón Grabar
@@ -163,13 +164,13 @@ Public Class Form2
     End Sub
 
     Private Sub Button2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Button2.KeyPress
-        If (Asc(e.KeyChar) = 13) Then
+        If (Asc(e.KeyChar) = Keys.Enter) Then
             Button2.Focus() 'Campo "BUTTON2" Botón Grabar
         End If
     End Sub
 
     Private Sub Button1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Button1.KeyPress
-        If (Asc(e.KeyChar) = 13) Then
+        If (Asc(e.KeyChar) = Keys.Enter) Then
             Button1.Focus() 'Campo "BUTTON1" Botón Nuevo
         End If
     End Sub
